@@ -132,7 +132,8 @@ Partial Public Class Form2
                     MMSec = UnitNumberSpeed * 514.44444444
                     SpeedLight = UnitNumberSpeed * 0.0000000017160019564
 
-                Case "Mach"
+                Case "Mach", "Speed of Sound (Air)"
+                    ' Mach 1 is the speed of sound in air, 340.29 m/s, so both choices convert alike.
                     UnitNumberSpeed = TxtUnitNumberSpeed.Text
                     Mach = UnitNumberSpeed
                     CMSec = UnitNumberSpeed * 34029

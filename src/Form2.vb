@@ -198,4 +198,107 @@ Partial Public Class Form2
 
     Private Counter As Decimal
 
+    Private Sub TxtUnitNumberWeight_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxtUnitNumberWeight.KeyPress
+        ' As on the other tabs, the first key press with no unit chosen sets the combo to Ounces.
+        If ChoiceWeight = "" Then
+            CmbChoiceWeight.Text = "Ounces"
+            ChoiceWeight = "Ounces"
+        End If
+        ' Digits, Backspace and the point edit the box; any other key, such as Enter, converts.
+        If ((e.KeyChar > ChrW(47) And e.KeyChar < ChrW(58)) Or e.KeyChar = ChrW(8) Or e.KeyChar = ChrW(46)) Then
+            e.Handled = False
+        Else
+            e.Handled = True
+            If String.IsNullOrWhiteSpace(TxtUnitNumberWeight.Text) Then
+                TxtUnitNumberWeight.Text = "1"
+            End If
+            ChoiceWeight = CmbChoiceWeight.Text
+            ' 1 ounce = 28.349523125 g, 1 pound = 16 ounces = 453.59237 g and 1 (short) ton =
+            ' 2000 pounds = 907184.74 g.
+            Select Case ChoiceWeight
+                Case "Grams"
+                    UnitNumberWeight = TxtUnitNumberWeight.Text
+                    Gram = UnitNumberWeight
+                    Kilogram = Gram / 1000
+                    Milligram = Gram * 1000
+                    Ounce = Gram / 28.349523125
+                    Pound = Gram / 453.59237
+                    Ton = Gram / 907184.74
+                Case "Kilograms"
+                    UnitNumberWeight = TxtUnitNumberWeight.Text
+                    Kilogram = UnitNumberWeight
+                    Gram = Kilogram * 1000
+                    Milligram = Kilogram * 1000000
+                    Ounce = Kilogram / 0.028349523125
+                    Pound = Kilogram / 0.45359237
+                    Ton = Kilogram / 907.18474
+                Case "Milligrams"
+                    UnitNumberWeight = TxtUnitNumberWeight.Text
+                    Milligram = UnitNumberWeight
+                    Gram = Milligram / 1000
+                    Kilogram = Milligram / 1000000
+                    Ounce = Milligram / 28349.523125
+                    Pound = Milligram / 453592.37
+                    Ton = Milligram / 907184740
+                Case "Ounces"
+                    UnitNumberWeight = TxtUnitNumberWeight.Text
+                    Ounce = UnitNumberWeight
+                    Gram = Ounce * 28.349523125
+                    Kilogram = Ounce * 0.028349523125
+                    Milligram = Ounce * 28349.523125
+                    Pound = Ounce / 16
+                    Ton = Ounce / 32000
+                Case "Pounds"
+                    UnitNumberWeight = TxtUnitNumberWeight.Text
+                    Pound = UnitNumberWeight
+                    Gram = Pound * 453.59237
+                    Kilogram = Pound * 0.45359237
+                    Milligram = Pound * 453592.37
+                    Ounce = Pound * 16
+                    Ton = Pound / 2000
+                Case "Tons"
+                    UnitNumberWeight = TxtUnitNumberWeight.Text
+                    Ton = UnitNumberWeight
+                    Gram = Ton * 907184.74
+                    Kilogram = Ton * 907.18474
+                    Milligram = Ton * 907184740
+                    Ounce = Ton * 32000
+                    Pound = Ton * 2000
+            End Select
+            TxtGrams.Text = Gram.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
+            TxtKilograms.Text = Kilogram.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
+            TxtMilligrams.Text = Milligram.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
+            TxtOunces.Text = Ounce.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
+            TxtPound.Text = Pound.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
+            TxtTon.Text = Ton.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' As on the Volume tab, picking a unit only records the choice; the next key that is not a
+    ''' digit, Backspace or the point converts.
+    ''' </summary>
+    Private Sub CmbChoiceWeight_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmbChoiceWeight.SelectedIndexChanged
+        ChoiceWeight = CmbChoiceWeight.Text
+    End Sub
+
+    Private Sub CmbChoiceLength_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmbChoiceLength.SelectedIndexChanged
+        ChoiceLength = CmbChoiceLength.Text
+    End Sub
+
+    ''' <summary>
+    ''' Counts the span between the two pickers' values, part days included. A month is the
+    ''' average 30.4375 days (365.25 / 12) and a year 365.25 days.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        TotalDays = (DateTimePickerEndDate.Value - DateTimePickerStartDate.Value).TotalDays
+        TotalWeeks = TotalDays / 7
+        TotalMonths = TotalDays / 30.4375
+        TotalYears = TotalDays / 365.25
+        TxtTotalDays.Text = TotalDays.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
+        TxtTotalWeeks.Text = TotalWeeks.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
+        TxtTotalMonths.Text = TotalMonths.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
+        TxtTotalYears.Text = TotalYears.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
+    End Sub
+
 End Class

@@ -1,0 +1,33 @@
+''' <summary>The Date &amp; Time tab: Calculate counts the span between the two pickers.</summary>
+Public Class DateTimeTests
+    Implements IDisposable
+
+    Private ReadOnly Converter As New WindowsApplication1.Form2()
+
+    Private Sub Calculate(start As Date, finish As Date)
+        Converter.Show()
+        Converter.Volume.SelectedTab = Converter.TabPage6
+        Converter.DateTimePickerStartDate.Value = start
+        Converter.DateTimePickerEndDate.Value = finish
+        Converter.Button2.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub CalculateCountsPartDaysWeeksMonthsAndYears()
+        Calculate(#01/01/2026 00:00:00#, #01/15/2026 12:00:00#)
+        Assert.Equal("14.5", Converter.TxtTotalDays.Text.Trim())
+        Assert.StartsWith("2.0714285714", Converter.TxtTotalWeeks.Text.Trim())
+        Assert.StartsWith("0.4763860369", Converter.TxtTotalMonths.Text.Trim())
+        Assert.StartsWith("0.0396988364", Converter.TxtTotalYears.Text.Trim())
+    End Sub
+
+    <Fact>
+    Public Sub EndBeforeStartGivesNegativeTotals()
+        Calculate(#01/15/2026 12:00:00#, #01/01/2026 00:00:00#)
+        Assert.Equal("-14.5", Converter.TxtTotalDays.Text.Replace(" ", ""))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Converter.Dispose()
+    End Sub
+End Class
