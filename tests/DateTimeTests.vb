@@ -1,6 +1,6 @@
 ''' <summary>The Date &amp; Time tab: Calculate counts the span between the two pickers.</summary>
 Public Class DateTimeTests
-    Implements IDisposable
+    Inherits FormsTest
 
     Private ReadOnly Converter As New WindowsApplication1.Form2()
 
@@ -25,9 +25,5 @@ Public Class DateTimeTests
     Public Sub EndBeforeStartGivesNegativeTotals()
         Calculate(#01/15/2026 12:00:00#, #01/01/2026 00:00:00#)
         Assert.Equal("-14.5", Converter.TxtTotalDays.Text.Replace(" ", ""))
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Converter.Dispose()
     End Sub
 End Class

@@ -1,6 +1,6 @@
 ''' <summary>The converter's menus and its Buy Now button.</summary>
 Public Class MenuTests
-    Implements IDisposable
+    Inherits FormsTest
 
     Private ReadOnly Converter As New WindowsApplication1.Form2()
 
@@ -32,11 +32,5 @@ Public Class MenuTests
         Converter.Button1.PerformClick()
         ' Under Mono the WebBrowser loads no page, so only the shop's window is looked for.
         Assert.Single(Application.OpenForms.OfType(Of WindowsApplication1.Browser)())
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each open In Application.OpenForms.Cast(Of Form)().ToArray()
-            open.Dispose()
-        Next
     End Sub
 End Class

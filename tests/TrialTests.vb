@@ -5,7 +5,7 @@
 ''' Settings are set in memory only.
 ''' </summary>
 Public Class TrialTests
-    Implements IDisposable
+    Inherits FormsTest
 
     Private ReadOnly Settings As WindowsApplication1.My.MySettings = WindowsApplication1.My.MySettings.Default
 
@@ -59,11 +59,5 @@ Public Class TrialTests
         Assert.True(check.Visible)
         Assert.Equal("Your 7-day trial has expired.", check.LblExpired.Text)
         Assert.Equal({check}, Application.OpenForms.Cast(Of Form)().ToArray())
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each open In Application.OpenForms.Cast(Of Form)().ToArray()
-            open.Dispose()
-        Next
     End Sub
 End Class
