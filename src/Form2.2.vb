@@ -22,15 +22,17 @@ Partial Public Class Form2
             If String.IsNullOrWhiteSpace(TxtUnitNumberLength.Text) Then
                 TxtUnitNumberLength.Text = "1"
             End If
+            ' Text that is no number, such as "." or "1..2", converts nothing.
+            If Not Decimal.TryParse(TxtUnitNumberLength.Text, Globalization.NumberStyles.Number, Globalization.CultureInfo.InvariantCulture, Nothing) Then Exit Sub
             ' If the combo text is not one of the nine names below, no case runs. The fields then
             ' keep their last values, and those are shown again.
             ChoiceLength = CmbChoiceLength.Text
             Select Case ChoiceLength
                 Case "Inch"
-                    ' The String is implicitly converted to Decimal. The factors below are Double
-                    ' literals, so each product is worked out in Double and converted back to
-                    ' Decimal on assignment.
-                    UnitNumberLength = TxtUnitNumberLength.Text
+                    ' The String is read as a Decimal with "." as its point. The factors below
+                    ' are Double literals, so each product is worked out in Double and converted
+                    ' back to Decimal on assignment.
+                    UnitNumberLength = Decimal.Parse(TxtUnitNumberLength.Text, Globalization.CultureInfo.InvariantCulture)
                     Inch = UnitNumberLength
                     Foot = Inch / 12
                     Yard = Inch / 36
@@ -43,7 +45,7 @@ Partial Public Class Form2
                     Meter = Inch * 0.0254
                     Kilometer = Inch * 0.0000254
                 Case "Foot"
-                    UnitNumberLength = TxtUnitNumberLength.Text
+                    UnitNumberLength = Decimal.Parse(TxtUnitNumberLength.Text, Globalization.CultureInfo.InvariantCulture)
                     Foot = UnitNumberLength
                     Inch = Foot * 12
                     Yard = Foot / 3
@@ -54,7 +56,7 @@ Partial Public Class Form2
                     Meter = Foot * 0.3048
                     Kilometer = Foot * 0.0003048
                 Case "Yard"
-                    UnitNumberLength = TxtUnitNumberLength.Text
+                    UnitNumberLength = Decimal.Parse(TxtUnitNumberLength.Text, Globalization.CultureInfo.InvariantCulture)
                     Yard = UnitNumberLength
                     Inch = Yard * 36
                     Foot = Yard * 3
@@ -65,7 +67,7 @@ Partial Public Class Form2
                     Meter = Yard * 0.9144
                     Kilometer = Yard * 0.0009144
                 Case "Mile"
-                    UnitNumberLength = TxtUnitNumberLength.Text
+                    UnitNumberLength = Decimal.Parse(TxtUnitNumberLength.Text, Globalization.CultureInfo.InvariantCulture)
                     Mile = UnitNumberLength
                     Inch = Mile * 63360
                     Foot = Mile * 5280
@@ -76,7 +78,7 @@ Partial Public Class Form2
                     Meter = Mile * 1609.344
                     Kilometer = Mile * 1.609344
                 Case "Millimeter"
-                    UnitNumberLength = TxtUnitNumberLength.Text
+                    UnitNumberLength = Decimal.Parse(TxtUnitNumberLength.Text, Globalization.CultureInfo.InvariantCulture)
                     Millimeter = UnitNumberLength
                     ' The metric-to-imperial factors are rounded reciprocals of the exact ones.
                     ' For example, 0.03937007874 is 1/25.4, so 25.4 mm shows as very nearly but
@@ -91,7 +93,7 @@ Partial Public Class Form2
                     Meter = Millimeter * 0.001
                     Kilometer = Millimeter * 0.000001
                 Case "Centimeter"
-                    UnitNumberLength = TxtUnitNumberLength.Text
+                    UnitNumberLength = Decimal.Parse(TxtUnitNumberLength.Text, Globalization.CultureInfo.InvariantCulture)
                     Centimeter = UnitNumberLength
                     Inch = Centimeter * 0.3937007874
                     Foot = Centimeter * 0.03280839895
@@ -102,7 +104,7 @@ Partial Public Class Form2
                     Meter = Centimeter * 0.01
                     Kilometer = Centimeter * 0.00001
                 Case "Decimeter"
-                    UnitNumberLength = TxtUnitNumberLength.Text
+                    UnitNumberLength = Decimal.Parse(TxtUnitNumberLength.Text, Globalization.CultureInfo.InvariantCulture)
                     Decimeter = UnitNumberLength
                     Inch = Decimeter * 3.937007874
                     Foot = Decimeter * 0.3280839895
@@ -113,7 +115,7 @@ Partial Public Class Form2
                     Meter = Decimeter * 0.1
                     Kilometer = Decimeter * 0.0001
                 Case "Meter"
-                    UnitNumberLength = TxtUnitNumberLength.Text
+                    UnitNumberLength = Decimal.Parse(TxtUnitNumberLength.Text, Globalization.CultureInfo.InvariantCulture)
                     Meter = UnitNumberLength
                     Inch = Meter * 39.37007874
                     Foot = Meter * 3.280839895
@@ -124,7 +126,7 @@ Partial Public Class Form2
                     Decimeter = Meter * 10
                     Kilometer = Meter * 0.001
                 Case "Kilometer"
-                    UnitNumberLength = TxtUnitNumberLength.Text
+                    UnitNumberLength = Decimal.Parse(TxtUnitNumberLength.Text, Globalization.CultureInfo.InvariantCulture)
                     Kilometer = UnitNumberLength
                     Inch = Kilometer * 39370.07874
                     Foot = Kilometer * 3280.839895
@@ -137,15 +139,15 @@ Partial Public Class Form2
             End Select
             ' The 0 before the point keeps a leading zero on values below 1, such as 0.5. The #
             ' places after the point drop trailing zeros.
-            TxtInch.Text = (Inch.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################"))
-            TxtFoot.Text = (Foot.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################"))
-            TxtYard.Text = (Yard.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################"))
-            TxtMile.Text = (Mile.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################"))
-            TxtMillimeter.Text = (Millimeter.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################"))
-            TxtCentimeter.Text = (Centimeter.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################"))
-            TxtDecimeter.Text = (Decimeter.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################"))
-            TxtMeter.Text = (Meter.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################"))
-            TxtKilometer.Text = (Kilometer.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################"))
+            TxtInch.Text = (Inch.ToString("#,##0.##############################"))
+            TxtFoot.Text = (Foot.ToString("#,##0.##############################"))
+            TxtYard.Text = (Yard.ToString("#,##0.##############################"))
+            TxtMile.Text = (Mile.ToString("#,##0.##############################"))
+            TxtMillimeter.Text = (Millimeter.ToString("#,##0.##############################"))
+            TxtCentimeter.Text = (Centimeter.ToString("#,##0.##############################"))
+            TxtDecimeter.Text = (Decimeter.ToString("#,##0.##############################"))
+            TxtMeter.Text = (Meter.ToString("#,##0.##############################"))
+            TxtKilometer.Text = (Kilometer.ToString("#,##0.##############################"))
         End If
     End Sub
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
@@ -156,7 +158,7 @@ Partial Public Class Form2
     End Sub
     Private Sub HelpToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles HelpToolStripMenuItem1.Click
         ' hh.exe is the Windows HTML Help viewer, and it opens the .chm file passed as its
-        ' argument.
-        Process.Start("hh.exe", "C:\Users\Developer\Documents\Visual Studio 2010\Projects\Ultimate Metric Converter\Ultimate Metric Converter\UMC Help Project.chm")
+        ' argument. The help file sits in the program's own folder.
+        Process.Start("hh.exe", """" & IO.Path.Combine(Application.StartupPath, "UMC Help Project.chm") & """")
     End Sub
 End Class

@@ -22,6 +22,8 @@ Partial Public Class Form2
             If String.IsNullOrWhiteSpace(TxtUnitNumberVolume.Text) Then
                 TxtUnitNumberVolume.Text = "1"
             End If
+            ' Text that is no number, such as "." or "1..2", converts nothing.
+            If Not Decimal.TryParse(TxtUnitNumberVolume.Text, Globalization.NumberStyles.Number, Globalization.CultureInfo.InvariantCulture, Nothing) Then Exit Sub
             ' The unit is reread from the combo at conversion time, so the value stored by the
             ' selection handler is overwritten here.
             ChoiceVolume = CmbChoiceVolume.Text
@@ -30,10 +32,10 @@ Partial Public Class Form2
             ' again.
             Select Case ChoiceVolume
                 Case "Barrell (US Liquid)"
-                    ' The box text is implicitly converted to Decimal using the current culture.
+                    ' The box text is read as a Decimal with "." as its point, whatever the culture.
                     ' Every Case repeats this, because the input is only read after the unit is
                     ' known.
-                    UnitNumberVolume = TxtUnitNumberVolume.Text
+                    UnitNumberVolume = Decimal.Parse(TxtUnitNumberVolume.Text, Globalization.CultureInfo.InvariantCulture)
                     Barrell = UnitNumberVolume
                     ' The Double literal makes this product a Double, which is narrowed back to
                     ' Decimal on assignment. Results therefore carry Double precision, and a
@@ -60,7 +62,7 @@ Partial Public Class Form2
                     Kiloliter = Barrell * 0.1192404712
                     Megaliter = Barrell * 0.0001192404712
                 Case "Cup"
-                    UnitNumberVolume = TxtUnitNumberVolume.Text
+                    UnitNumberVolume = Decimal.Parse(TxtUnitNumberVolume.Text, Globalization.CultureInfo.InvariantCulture)
                     Cup = UnitNumberVolume
                     Barrell = Cup * 0.0019841269841
                     Drum = Cup * 0.0011363636364
@@ -80,7 +82,7 @@ Partial Public Class Form2
                     Kiloliter = Cup * 0.0002365882365
                     Megaliter = Cup * 0.0000002365882365
                 Case "Drum (US Petroleum)"
-                    UnitNumberVolume = TxtUnitNumberVolume.Text
+                    UnitNumberVolume = Decimal.Parse(TxtUnitNumberVolume.Text, Globalization.CultureInfo.InvariantCulture)
                     Drum = UnitNumberVolume
                     Barrell = Drum * 1.746031746
                     Cup = Drum * 880
@@ -100,7 +102,7 @@ Partial Public Class Form2
                     Kiloliter = Drum * 0.20819764812
                     Megaliter = Drum * 0.00020819764812
                 Case "Fifth"
-                    UnitNumberVolume = TxtUnitNumberVolume.Text
+                    UnitNumberVolume = Decimal.Parse(TxtUnitNumberVolume.Text, Globalization.CultureInfo.InvariantCulture)
                     Fifth = UnitNumberVolume
                     Barrell = Fifth * 0.006349206349
                     Cup = Fifth * 3.2
@@ -121,7 +123,7 @@ Partial Public Class Form2
                     Kiloliter = Fifth * 0.0007570823568
                     Megaliter = Fifth * 0.0000007570823568
                 Case "Gallon"
-                    UnitNumberVolume = TxtUnitNumberVolume.Text
+                    UnitNumberVolume = Decimal.Parse(TxtUnitNumberVolume.Text, Globalization.CultureInfo.InvariantCulture)
                     Gallon = UnitNumberVolume
                     Barrell = Gallon * 0.031746031745
                     Cup = Gallon * 16
@@ -140,7 +142,7 @@ Partial Public Class Form2
                     Kiloliter = Gallon * 0.003785411784
                     Megaliter = Gallon * 0.000003785411784
                 Case "Ounce"
-                    UnitNumberVolume = TxtUnitNumberVolume.Text
+                    UnitNumberVolume = Decimal.Parse(TxtUnitNumberVolume.Text, Globalization.CultureInfo.InvariantCulture)
                     ' The Ounce choice fills FluidOunce. The Ounce field is never assigned in this
                     ' handler.
                     FluidOunce = UnitNumberVolume
@@ -163,7 +165,7 @@ Partial Public Class Form2
                     Kiloliter = FluidOunce * 0.000029573529563
                     Megaliter = FluidOunce * 0.000000029573529563
                 Case "Pint"
-                    UnitNumberVolume = TxtUnitNumberVolume.Text
+                    UnitNumberVolume = Decimal.Parse(TxtUnitNumberVolume.Text, Globalization.CultureInfo.InvariantCulture)
                     Pint = UnitNumberVolume
                     Barrell = Pint * 0.0039682539681
                     Cup = Pint * 2
@@ -182,7 +184,7 @@ Partial Public Class Form2
                     Kiloliter = Pint * 0.000473176473
                     Megaliter = Pint * 0.000000473176473
                 Case "Quart"
-                    UnitNumberVolume = TxtUnitNumberVolume.Text
+                    UnitNumberVolume = Decimal.Parse(TxtUnitNumberVolume.Text, Globalization.CultureInfo.InvariantCulture)
                     Quart = UnitNumberVolume
                     Barrell = Quart * 0.0079365079362
                     Cup = Quart * 4
@@ -201,7 +203,7 @@ Partial Public Class Form2
                     Kiloliter = Quart * 0.000946352946
                     Megaliter = Quart * 0.000000946352946
                 Case "Shot"
-                    UnitNumberVolume = TxtUnitNumberVolume.Text
+                    UnitNumberVolume = Decimal.Parse(TxtUnitNumberVolume.Text, Globalization.CultureInfo.InvariantCulture)
                     Shot = UnitNumberVolume
                     Barrell = Shot * 0.00024801587301
                     Cup = Shot * 0.125
@@ -220,7 +222,7 @@ Partial Public Class Form2
                     Kiloliter = Shot * 0.000029573529563
                     Megaliter = Shot * 0.000000029573529563
                 Case "Teaspoon"
-                    UnitNumberVolume = TxtUnitNumberVolume.Text
+                    UnitNumberVolume = Decimal.Parse(TxtUnitNumberVolume.Text, Globalization.CultureInfo.InvariantCulture)
                     Teaspoon = UnitNumberVolume
                     Barrell = Teaspoon * 0.000041335978835
                     Cup = Teaspoon * 0.020833333334
@@ -239,7 +241,7 @@ Partial Public Class Form2
                     Kiloliter = Teaspoon * 0.0000049289215938
                     Megaliter = Teaspoon * 0.0000000049289215938
                 Case "Tablespoon"
-                    UnitNumberVolume = TxtUnitNumberVolume.Text
+                    UnitNumberVolume = Decimal.Parse(TxtUnitNumberVolume.Text, Globalization.CultureInfo.InvariantCulture)
                     Tablespoon = UnitNumberVolume
                     Barrell = Tablespoon * 0.0001240079365
                     Cup = Tablespoon * 0.0625
@@ -260,7 +262,7 @@ Partial Public Class Form2
                 ' These factors are the Liter factors × 10^-6. For example, 0.26417205236 gal per
                 ' liter becomes 0.00000026417205236 gal per microliter.
                 Case "Microliter"
-                    UnitNumberVolume = TxtUnitNumberVolume.Text
+                    UnitNumberVolume = Decimal.Parse(TxtUnitNumberVolume.Text, Globalization.CultureInfo.InvariantCulture)
                     Microliter = UnitNumberVolume
                     Barrell = Microliter * 0.0000000083864143603
                     Cup = Microliter * 0.0000042267528377
@@ -279,7 +281,7 @@ Partial Public Class Form2
                     Kiloliter = Microliter * 0.000000001
                     Megaliter = Microliter * 0.000000000001
                 Case "Milliliter"
-                    UnitNumberVolume = TxtUnitNumberVolume.Text
+                    UnitNumberVolume = Decimal.Parse(TxtUnitNumberVolume.Text, Globalization.CultureInfo.InvariantCulture)
                     Milliliter = UnitNumberVolume
                     Barrell = Milliliter * 0.0000083864143603
                     Cup = Milliliter * 0.0042267528377
@@ -298,7 +300,7 @@ Partial Public Class Form2
                     Kiloliter = Milliliter * 0.000001
                     Megaliter = Milliliter * 0.000000001
                 Case "Liter"
-                    UnitNumberVolume = TxtUnitNumberVolume.Text
+                    UnitNumberVolume = Decimal.Parse(TxtUnitNumberVolume.Text, Globalization.CultureInfo.InvariantCulture)
                     Liter = UnitNumberVolume
                     Barrell = Liter * 0.0083864143603
                     Cup = Liter * 4.2267528377
@@ -317,7 +319,7 @@ Partial Public Class Form2
                     Kiloliter = Liter * 0.001
                     Megaliter = Liter * 0.000001
                 Case "Kiloliter"
-                    UnitNumberVolume = TxtUnitNumberVolume.Text
+                    UnitNumberVolume = Decimal.Parse(TxtUnitNumberVolume.Text, Globalization.CultureInfo.InvariantCulture)
                     Kiloliter = UnitNumberVolume
                     ' These factors are the Liter factors × 1000. For example, 0.26417205236 gal
                     ' per liter becomes 264.17205236 gal per kiloliter.
@@ -338,7 +340,7 @@ Partial Public Class Form2
                     Liter = Kiloliter * 1000
                     Megaliter = Kiloliter * 0.001
                 Case "Megaliter"
-                    UnitNumberVolume = TxtUnitNumberVolume.Text
+                    UnitNumberVolume = Decimal.Parse(TxtUnitNumberVolume.Text, Globalization.CultureInfo.InvariantCulture)
                     Megaliter = UnitNumberVolume
                     Barrell = Megaliter * 8386.4143603
                     Cup = Megaliter * 4226752.8377
@@ -362,22 +364,22 @@ Partial Public Class Form2
             ' "##0" keeps at least one integer digit, so 0.5 shows as "0.5". The 30 '#' after the
             ' point show up to 30 decimals with trailing zeros dropped, although Decimal holds at
             ' most 28. Output follows the current culture's separators.
-            TxtBarrell.Text = Barrell.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtCup.Text = Cup.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtDrum.Text = Drum.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtFifth.Text = Fifth.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtGallon.Text = Gallon.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtFluidOunce.Text = FluidOunce.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtPint.Text = Pint.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtQuart.Text = Quart.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtShot.Text = Shot.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtTeaspoon.Text = Teaspoon.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtTablespoon.Text = Tablespoon.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtMicroliter.Text = Microliter.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtMilliliter.Text = Milliliter.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtLiter.Text = Liter.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtKiloliter.Text = Kiloliter.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtMegaliter.Text = Megaliter.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
+            TxtBarrell.Text = Barrell.ToString("#,##0.##############################")
+            TxtCup.Text = Cup.ToString("#,##0.##############################")
+            TxtDrum.Text = Drum.ToString("#,##0.##############################")
+            TxtFifth.Text = Fifth.ToString("#,##0.##############################")
+            TxtGallon.Text = Gallon.ToString("#,##0.##############################")
+            TxtFluidOunce.Text = FluidOunce.ToString("#,##0.##############################")
+            TxtPint.Text = Pint.ToString("#,##0.##############################")
+            TxtQuart.Text = Quart.ToString("#,##0.##############################")
+            TxtShot.Text = Shot.ToString("#,##0.##############################")
+            TxtTeaspoon.Text = Teaspoon.ToString("#,##0.##############################")
+            TxtTablespoon.Text = Tablespoon.ToString("#,##0.##############################")
+            TxtMicroliter.Text = Microliter.ToString("#,##0.##############################")
+            TxtMilliliter.Text = Milliliter.ToString("#,##0.##############################")
+            TxtLiter.Text = Liter.ToString("#,##0.##############################")
+            TxtKiloliter.Text = Kiloliter.ToString("#,##0.##############################")
+            TxtMegaliter.Text = Megaliter.ToString("#,##0.##############################")
         End If
     End Sub
 

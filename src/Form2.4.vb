@@ -25,6 +25,8 @@ Partial Public Class Form2
             If String.IsNullOrWhiteSpace(TxtUnitNumberSpeed.Text) Then
                 TxtUnitNumberSpeed.Text = "1"
             End If
+            ' Text that is no number, such as "." or "1..2", converts nothing.
+            If Not Decimal.TryParse(TxtUnitNumberSpeed.Text, Globalization.NumberStyles.Number, Globalization.CultureInfo.InvariantCulture, Nothing) Then Exit Sub
             ChoiceSpeed = CmbChoiceSpeed.Text
 
             ' Case labels must equal the combo box item text exactly. If none matches, no field is
@@ -33,10 +35,9 @@ Partial Public Class Form2
             Select Case ChoiceSpeed
 
                 Case "Centimeters/Second"
-                    ' The String-to-Decimal conversion is implicit, so it needs Option Strict Off.
-                    ' The text is parsed with the current culture and must hold a single number,
-                    ' or the conversion throws InvalidCastException.
-                    UnitNumberSpeed = TxtUnitNumberSpeed.Text
+                    ' The text is read as a Decimal with "." as its point, whatever the culture;
+                    ' text that is no number has already ended the conversion above.
+                    UnitNumberSpeed = Decimal.Parse(TxtUnitNumberSpeed.Text, Globalization.CultureInfo.InvariantCulture)
                     CMSec = UnitNumberSpeed
                     ' Fractional factors are Double literals, so Decimal times Double is worked
                     ' out in Double and narrowed back to Decimal on assignment. The result keeps
@@ -58,7 +59,7 @@ Partial Public Class Form2
                     SpeedLight = UnitNumberSpeed * 0.00000000003335640952
 
                 Case "Feet/Second"
-                    UnitNumberSpeed = TxtUnitNumberSpeed.Text
+                    UnitNumberSpeed = Decimal.Parse(TxtUnitNumberSpeed.Text, Globalization.CultureInfo.InvariantCulture)
                     FeetSec = UnitNumberSpeed
                     CMSec = UnitNumberSpeed * 30.48
                     InchSec = UnitNumberSpeed * 12
@@ -73,7 +74,7 @@ Partial Public Class Form2
                     SpeedLight = UnitNumberSpeed * 0.0000000010167033622
 
                 Case "Inches/Second"
-                    UnitNumberSpeed = TxtUnitNumberSpeed.Text
+                    UnitNumberSpeed = Decimal.Parse(TxtUnitNumberSpeed.Text, Globalization.CultureInfo.InvariantCulture)
                     InchSec = UnitNumberSpeed
                     CMSec = UnitNumberSpeed * 2.54
                     FeetSec = UnitNumberSpeed * 0.083333333333
@@ -88,7 +89,7 @@ Partial Public Class Form2
                     SpeedLight = UnitNumberSpeed * 0.00000000008472528018
 
                 Case "Kilometer/Hour"
-                    UnitNumberSpeed = TxtUnitNumberSpeed.Text
+                    UnitNumberSpeed = Decimal.Parse(TxtUnitNumberSpeed.Text, Globalization.CultureInfo.InvariantCulture)
                     KMHr = UnitNumberSpeed
                     CMSec = UnitNumberSpeed * 27.777777778
                     FeetSec = UnitNumberSpeed * 0.91134441529
@@ -103,7 +104,7 @@ Partial Public Class Form2
                     SpeedLight = UnitNumberSpeed * 0.00000000092656693111
 
                 Case "Kilometers/Second"
-                    UnitNumberSpeed = TxtUnitNumberSpeed.Text
+                    UnitNumberSpeed = Decimal.Parse(TxtUnitNumberSpeed.Text, Globalization.CultureInfo.InvariantCulture)
                     KMSec = UnitNumberSpeed
                     CMSec = UnitNumberSpeed * 100000
                     FeetSec = UnitNumberSpeed * 3280.839895
@@ -118,7 +119,7 @@ Partial Public Class Form2
                     SpeedLight = UnitNumberSpeed * 0.000003335640952
 
                 Case "Knots"
-                    UnitNumberSpeed = TxtUnitNumberSpeed.Text
+                    UnitNumberSpeed = Decimal.Parse(TxtUnitNumberSpeed.Text, Globalization.CultureInfo.InvariantCulture)
                     Knots = UnitNumberSpeed
                     CMSec = UnitNumberSpeed * 51.444444444
                     FeetSec = UnitNumberSpeed * 1.6878098571
@@ -134,7 +135,7 @@ Partial Public Class Form2
 
                 Case "Mach", "Speed of Sound (Air)"
                     ' Mach 1 is the speed of sound in air, 340.29 m/s, so both choices convert alike.
-                    UnitNumberSpeed = TxtUnitNumberSpeed.Text
+                    UnitNumberSpeed = Decimal.Parse(TxtUnitNumberSpeed.Text, Globalization.CultureInfo.InvariantCulture)
                     Mach = UnitNumberSpeed
                     CMSec = UnitNumberSpeed * 34029
                     FeetSec = UnitNumberSpeed * 1116.4370079
@@ -149,7 +150,7 @@ Partial Public Class Form2
                     SpeedLight = UnitNumberSpeed * 0.0000011350852595
 
                 Case "Meters/Second"
-                    UnitNumberSpeed = TxtUnitNumberSpeed.Text
+                    UnitNumberSpeed = Decimal.Parse(TxtUnitNumberSpeed.Text, Globalization.CultureInfo.InvariantCulture)
                     MetersSec = UnitNumberSpeed
                     CMSec = UnitNumberSpeed * 100
                     FeetSec = UnitNumberSpeed * 3.280839895
@@ -164,7 +165,7 @@ Partial Public Class Form2
                     SpeedLight = UnitNumberSpeed * 0.000000003335640952
 
                 Case "Miles Per Hour"
-                    UnitNumberSpeed = TxtUnitNumberSpeed.Text
+                    UnitNumberSpeed = Decimal.Parse(TxtUnitNumberSpeed.Text, Globalization.CultureInfo.InvariantCulture)
                     MPH = UnitNumberSpeed
                     CMSec = UnitNumberSpeed * 44.704
                     FeetSec = UnitNumberSpeed * 1.4666666667
@@ -179,7 +180,7 @@ Partial Public Class Form2
                     SpeedLight = UnitNumberSpeed * 0.0000000014911649312
 
                 Case "Miles/Second"
-                    UnitNumberSpeed = TxtUnitNumberSpeed.Text
+                    UnitNumberSpeed = Decimal.Parse(TxtUnitNumberSpeed.Text, Globalization.CultureInfo.InvariantCulture)
                     MilesSec = UnitNumberSpeed
                     CMSec = UnitNumberSpeed * 160934.4
                     FeetSec = UnitNumberSpeed * 5280
@@ -194,7 +195,7 @@ Partial Public Class Form2
                     SpeedLight = UnitNumberSpeed * 0.0000053681937522
 
                 Case "Millimeters/Second"
-                    UnitNumberSpeed = TxtUnitNumberSpeed.Text
+                    UnitNumberSpeed = Decimal.Parse(TxtUnitNumberSpeed.Text, Globalization.CultureInfo.InvariantCulture)
                     MMSec = UnitNumberSpeed
                     CMSec = UnitNumberSpeed * 0.1
                     FeetSec = UnitNumberSpeed * 0.003280839895
@@ -209,7 +210,7 @@ Partial Public Class Form2
                     SpeedLight = UnitNumberSpeed * 0.000000000003335640952
 
                 Case "Speed of Light (Vacuum)"
-                    UnitNumberSpeed = TxtUnitNumberSpeed.Text
+                    UnitNumberSpeed = Decimal.Parse(TxtUnitNumberSpeed.Text, Globalization.CultureInfo.InvariantCulture)
                     SpeedLight = UnitNumberSpeed
                     CMSec = UnitNumberSpeed * 29979245800
                     FeetSec = UnitNumberSpeed * 983571056.43
@@ -232,18 +233,18 @@ Partial Public Class Form2
             ' "##0" keeps at least one digit before the point, so 0.5 shows as "0.5". The # places
             ' after the point drop trailing zeros. Every output line repeats this pattern, so
             ' change them all together.
-            TxtCMSec.Text = CMSec.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtFeetSec.Text = FeetSec.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtInchSec.Text = InchSec.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtKmHr.Text = KMHr.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtKmSec.Text = KMSec.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtKnots.Text = Knots.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtMach.Text = Mach.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtMetersSec.Text = MetersSec.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtMPH.Text = MPH.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtMilesSec.Text = MilesSec.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtMMSec.Text = MMSec.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtSpeedLight.Text = SpeedLight.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
+            TxtCMSec.Text = CMSec.ToString("#,##0.##############################")
+            TxtFeetSec.Text = FeetSec.ToString("#,##0.##############################")
+            TxtInchSec.Text = InchSec.ToString("#,##0.##############################")
+            TxtKmHr.Text = KMHr.ToString("#,##0.##############################")
+            TxtKmSec.Text = KMSec.ToString("#,##0.##############################")
+            TxtKnots.Text = Knots.ToString("#,##0.##############################")
+            TxtMach.Text = Mach.ToString("#,##0.##############################")
+            TxtMetersSec.Text = MetersSec.ToString("#,##0.##############################")
+            TxtMPH.Text = MPH.ToString("#,##0.##############################")
+            TxtMilesSec.Text = MilesSec.ToString("#,##0.##############################")
+            TxtMMSec.Text = MMSec.ToString("#,##0.##############################")
+            TxtSpeedLight.Text = SpeedLight.ToString("#,##0.##############################")
         End If
 
     End Sub
@@ -272,6 +273,8 @@ Partial Public Class Form2
             If String.IsNullOrWhiteSpace(TxtUnitNumberTemperature.Text) Then
                 TxtUnitNumberTemperature.Text = "1"
             End If
+            ' Text that is no number, such as "." or "1..2", converts nothing.
+            If Not Decimal.TryParse(TxtUnitNumberTemperature.Text, Globalization.NumberStyles.Number, Globalization.CultureInfo.InvariantCulture, Nothing) Then Exit Sub
 
             ChoiceTemperature = CmbChoiceTemperature.Text
 
@@ -279,7 +282,7 @@ Partial Public Class Form2
             ' an unmatched choice leaves the previous values on screen.
             Select Case ChoiceTemperature
                 Case "Celsius"
-                    UnitNumberTemperature = TxtUnitNumberTemperature.Text
+                    UnitNumberTemperature = Decimal.Parse(TxtUnitNumberTemperature.Text, Globalization.CultureInfo.InvariantCulture)
                     Celsius = UnitNumberTemperature
                     ' Example: 100 °C gives 212 °F, 671.67 °R, 80 °Ré and 373.15 K.
                     Fahrenheit = UnitNumberTemperature * 1.8 + 32
@@ -291,7 +294,7 @@ Partial Public Class Form2
                     Kelvin = UnitNumberTemperature + 273.15
 
                 Case "Fahrenheit"
-                    UnitNumberTemperature = TxtUnitNumberTemperature.Text
+                    UnitNumberTemperature = Decimal.Parse(TxtUnitNumberTemperature.Text, Globalization.CultureInfo.InvariantCulture)
                     Fahrenheit = UnitNumberTemperature
                     Celsius = (UnitNumberTemperature - 32) / 1.8
                     Rankine = UnitNumberTemperature + 459.67
@@ -301,7 +304,7 @@ Partial Public Class Form2
                     Kelvin = (UnitNumberTemperature - 32) / 1.8 + 273.15
 
                 Case "Rankine"
-                    UnitNumberTemperature = TxtUnitNumberTemperature.Text
+                    UnitNumberTemperature = Decimal.Parse(TxtUnitNumberTemperature.Text, Globalization.CultureInfo.InvariantCulture)
                     Rankine = UnitNumberTemperature
                     Fahrenheit = UnitNumberTemperature - 459.67
                     Celsius = (UnitNumberTemperature - 32 - 459.67) / 1.8
@@ -311,7 +314,7 @@ Partial Public Class Form2
                     Kelvin = UnitNumberTemperature / 1.8
 
                 Case "Reaumur"
-                    UnitNumberTemperature = TxtUnitNumberTemperature.Text
+                    UnitNumberTemperature = Decimal.Parse(TxtUnitNumberTemperature.Text, Globalization.CultureInfo.InvariantCulture)
                     Reaumur = UnitNumberTemperature
                     ' 1 °Ré is 1.25 °C, because 0.8 °Ré per °C inverts to 1.25. Example: 80 °Ré
                     ' gives 100 °C.
@@ -321,7 +324,7 @@ Partial Public Class Form2
                     Kelvin = UnitNumberTemperature * 1.25 + 273.15
 
                 Case "kelvin"
-                    UnitNumberTemperature = TxtUnitNumberTemperature.Text
+                    UnitNumberTemperature = Decimal.Parse(TxtUnitNumberTemperature.Text, Globalization.CultureInfo.InvariantCulture)
                     Kelvin = UnitNumberTemperature
                     Celsius = UnitNumberTemperature - 273.15
                     ' Example: 273.15 K × 1.8 − 459.67 = 32 °F.
@@ -331,11 +334,11 @@ Partial Public Class Form2
 
             End Select
 
-            TxtCelsius.Text = Celsius.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtFahrenheit.Text = Fahrenheit.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtRankine.Text = Rankine.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtReaumur.Text = Reaumur.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtKelvin.Text = Kelvin.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
+            TxtCelsius.Text = Celsius.ToString("#,##0.##############################")
+            TxtFahrenheit.Text = Fahrenheit.ToString("#,##0.##############################")
+            TxtRankine.Text = Rankine.ToString("#,##0.##############################")
+            TxtReaumur.Text = Reaumur.ToString("#,##0.##############################")
+            TxtKelvin.Text = Kelvin.ToString("#,##0.##############################")
         End If
 
     End Sub

@@ -27,6 +27,8 @@ Partial Public Class Form2
             If String.IsNullOrWhiteSpace(TxtUnitNumberArea.Text) Then
                 TxtUnitNumberArea.Text = "1"
             End If
+            ' Text that is no number, such as "." or "1..2", converts nothing.
+            If Not Decimal.TryParse(TxtUnitNumberArea.Text, Globalization.NumberStyles.Number, Globalization.CultureInfo.InvariantCulture, Nothing) Then Exit Sub
 
             ' The combo text is read again on every conversion. The "Acre" default set at the top
             ' only matters while the combo box is still empty. Each Case label below must match
@@ -45,7 +47,7 @@ Partial Public Class Form2
                 ' 43560 square feet here, and "Square Foot" gives 0.000022956841139 (1/43560)
                 ' acres.
                 Case "Acre"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     Acre = UnitNumberArea
                     ' Survey units are built on the US survey foot of 1200/3937 m rather than
                     ' 0.3048 m, so each survey area is about 4 parts per million larger. One acre
@@ -91,7 +93,7 @@ Partial Public Class Form2
                 ' parts per million larger than under "Acre", for example 40468726.267 cm² against
                 ' 40468564.224.
                 Case "Acre (Survey)"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     AcreSurvey = UnitNumberArea
                     Acre = UnitNumberArea * 1.0000040042
                     SquareCentimeter = UnitNumberArea * 40468726.267
@@ -123,7 +125,7 @@ Partial Public Class Form2
                 ' Metric prefixes step by a factor of 100 in area: 1 cm² = 0.01 dm² = 0.0001 m² =
                 ' 1e-10 km² = 1e-16 Mm².
                 Case "Square Centimeter"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareCentimeter = UnitNumberArea
                     Acre = UnitNumberArea * 0.000000024710538147
                     AcreSurvey = UnitNumberArea * 0.000000024710439202
@@ -152,7 +154,7 @@ Partial Public Class Form2
                 ' 69696 = 264², a square 264 ft (1/20 mile) on a side. That gives 400 per square
                 ' mile and 1.6 acres.
                 Case "Square City Block (East US)"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareCityBlockEast = UnitNumberArea
                     Acre = UnitNumberArea * 1.6
                     AcreSurvey = UnitNumberArea * 1.5999935933
@@ -181,7 +183,7 @@ Partial Public Class Form2
                 ' 108900 = 330², a square 1/16 mile on a side. That gives 256 per square mile and
                 ' 2.5 acres.
                 Case "Square City Block (Midwest US)"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareCityBlockMidwest = UnitNumberArea
                     Acre = UnitNumberArea * 2.5
                     AcreSurvey = UnitNumberArea * 2.4999899896
@@ -214,7 +216,7 @@ Partial Public Class Form2
                 ' 278784 = 528², a square 1/10 mile on a side. That gives 100 per square mile and
                 ' 6.4 acres.
                 Case "Square City Block (South, West US)"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareCityBlockSouth = UnitNumberArea
                     Acre = UnitNumberArea * 6.3999999999
                     AcreSurvey = UnitNumberArea * 6.3999743733
@@ -243,7 +245,7 @@ Partial Public Class Form2
                 ' The cubit in this table is 1.5 ft (18 in). A square cubit is therefore 2.25 ft²,
                 ' 324 in² and 0.25 yd², and 0.20903184 m² = 2.25 × 0.09290304.
                 Case "Square Cubit"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareCubit = UnitNumberArea
                     Acre = UnitNumberArea * 0.000051652892562
                     AcreSurvey = UnitNumberArea * 0.000051652685736
@@ -270,7 +272,7 @@ Partial Public Class Form2
                     SquareYardSurvey = UnitNumberArea * 0.24999899896
 
                 Case "Square Decimeter"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareDecimeter = UnitNumberArea
                     Acre = UnitNumberArea * 0.0000024710538147
                     AcreSurvey = UnitNumberArea * 0.0000024710439202
@@ -297,7 +299,7 @@ Partial Public Class Form2
                     SquareYardSurvey = UnitNumberArea * 0.011959852574
 
                 Case "Square Dekameter"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareDekameter = UnitNumberArea
                     Acre = UnitNumberArea * 0.024710538147
                     AcreSurvey = UnitNumberArea * 0.024710439202
@@ -324,7 +326,7 @@ Partial Public Class Form2
                     SquareYardSurvey = UnitNumberArea * 119.59852574
 
                 Case "Square Foot"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareFoot = UnitNumberArea
                     Acre = UnitNumberArea * 0.000022956841139
                     AcreSurvey = UnitNumberArea * 0.000022956749216
@@ -353,7 +355,7 @@ Partial Public Class Form2
                     SquareYardSurvey = UnitNumberArea * 0.1111106662
 
                 Case "Square Foot (Survey)"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareFootSurvey = UnitNumberArea
                     Acre = UnitNumberArea * 0.000022956933062
                     AcreSurvey = UnitNumberArea * 0.000022956841139
@@ -383,7 +385,7 @@ Partial Public Class Form2
                     SquareYardSurvey = UnitNumberArea * 0.11111111111
 
                 Case "Square Furlong"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareFurlong = UnitNumberArea
                     Acre = UnitNumberArea * 10.000039976
                     AcreSurvey = UnitNumberArea * 9.999999934
@@ -412,7 +414,7 @@ Partial Public Class Form2
                 ' Each factor here is the "Square Meter" factor times 10000. A square hectometre
                 ' is 2.4710538147 acres.
                 Case "Square Hectometer"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareHectometer = UnitNumberArea
                     Acre = UnitNumberArea * 2.4710538147
                     AcreSurvey = UnitNumberArea * 2.4710439202
@@ -441,7 +443,7 @@ Partial Public Class Form2
                 ' 6.4516 cm² is 2.54 cm squared. The survey factor 0.99999599585 matches the acre
                 ' pair because both scale with the square of the same length ratio.
                 Case "Square Inch"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareInch = UnitNumberArea
                     Acre = UnitNumberArea * 0.00000015942250791
                     AcreSurvey = UnitNumberArea * 0.00000015942186956
@@ -468,7 +470,7 @@ Partial Public Class Form2
                     SquareYardSurvey = UnitNumberArea * 0.00077160184864
 
                 Case "Square Inch (Survey)"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareInchSurvey = UnitNumberArea
                     Acre = UnitNumberArea * 0.00000015942314626
                     AcreSurvey = UnitNumberArea * 0.00000015942250791
@@ -497,7 +499,7 @@ Partial Public Class Form2
                 ' Each factor here is the "Square Meter" factor times 1e6. For example,
                 ' 247.10538147 acres per square kilometre.
                 Case "Square Kilometer"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareKilometer = UnitNumberArea
                     Acre = UnitNumberArea * 247.10538147
                     AcreSurvey = UnitNumberArea * 247.10439202
@@ -526,7 +528,7 @@ Partial Public Class Form2
                 ' Each factor here is the "Square Meter" factor times 1e12. For example,
                 ' 247105381.47 acres = 1e12 × 0.00024710538147, and square millimetres reach 1e18.
                 Case "Square Megameter"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareMegameter = UnitNumberArea
                     Acre = UnitNumberArea * 247105381.47
                     AcreSurvey = UnitNumberArea * 247104392.02
@@ -555,7 +557,7 @@ Partial Public Class Form2
                 ' These factors are the base for every metric Case. Multiply by 100 per prefix
                 ' step to get the decimeter, dekameter and other Cases.
                 Case "Square Meter"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareMeter = UnitNumberArea
                     Acre = UnitNumberArea * 0.00024710538147
                     AcreSurvey = UnitNumberArea * 0.00024710439202
@@ -584,7 +586,7 @@ Partial Public Class Form2
                 ' 27878400 = 5280² square feet per square mile. The 640 acres appear as
                 ' 639.99999999 because the factor is rounded.
                 Case "Square Mile"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareMile = UnitNumberArea
                     Acre = UnitNumberArea * 639.99999999
                     AcreSurvey = UnitNumberArea * 639.99743733
@@ -614,7 +616,7 @@ Partial Public Class Form2
                 ' is 1.324293338 square statute miles, and this ratio scales the other non-metric
                 ' factors in this Case.
                 Case "Square Mile (Nautical)"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareMileNautical = UnitNumberArea
                     Acre = UnitNumberArea * 847.54773632
                     AcreSurvey = UnitNumberArea * 847.5443426
@@ -643,7 +645,7 @@ Partial Public Class Form2
                 ' This Case is the reverse of the "Square Mile" survey pair. One survey square
                 ' mile is 1.0000040115 square miles and about 640 survey acres.
                 Case "Square mile (survey, U.S. statute)"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareMileSurvey = UnitNumberArea
                     Acre = UnitNumberArea * 640.00256734
                     AcreSurvey = UnitNumberArea * 640.00000467
@@ -672,7 +674,7 @@ Partial Public Class Form2
                 ' These are the "Square Centimeter" factors times 0.01. For example, 1 mm² =
                 ' 0.0001 dm² = 0.000001 m².
                 Case "Square Millimeter"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareMillimeter = UnitNumberArea
                     Acre = UnitNumberArea * 0.00000000024710538147
                     AcreSurvey = UnitNumberArea * 0.00000000024710439202
@@ -701,7 +703,7 @@ Partial Public Class Form2
                 ' A square yard is exactly 9 ft², 1296 in² and 4 square cubits. The metric factor
                 ' 0.83612736 is 9 × 0.09290304.
                 Case "Square Yard"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareYard = UnitNumberArea
                     Acre = UnitNumberArea * 0.00020661157025
                     AcreSurvey = UnitNumberArea * 0.00020661074294
@@ -728,7 +730,7 @@ Partial Public Class Form2
                     SquareYardSurvey = UnitNumberArea * 0.99999599584
 
                 Case "Square Yard (Survey)"
-                    UnitNumberArea = TxtUnitNumberArea.Text
+                    UnitNumberArea = Decimal.Parse(TxtUnitNumberArea.Text, Globalization.CultureInfo.InvariantCulture)
                     SquareYardSurvey = UnitNumberArea
                     Acre = UnitNumberArea * 0.00020661239756
                     AcreSurvey = UnitNumberArea * 0.00020661157025
@@ -762,30 +764,30 @@ Partial Public Class Form2
             ' and drop trailing zeros, so 43560 shows with no decimal part. A value that needs
             ' more than 30 decimals to reach its first digit shows as 0. The source unit's own box
             ' is refilled as well, with the typed value in this format.
-            TxtAcre.Text = Acre.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtAcreSurvey.Text = AcreSurvey.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtSquareCentimeter.Text = SquareCentimeter.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtCityBlockEast.Text = SquareCityBlockEast.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtCityBlockMidwest.Text = SquareCityBlockMidwest.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtCityBlockSouth.Text = SquareCityBlockSouth.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtSquareCubit.Text = SquareCubit.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtSquareDecimeter.Text = SquareDecimeter.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtSquareDekamter.Text = SquareDekameter.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtSquareFoot.Text = SquareFoot.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtSquareFootSurvey.Text = SquareFootSurvey.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtSquareFurlong.Text = SquareFurlong.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtSquareHectometer.Text = SquareHectometer.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtSquareInch.Text = SquareInch.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtSquareInchSurvey.Text = SquareInchSurvey.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtSquareKilometer.Text = SquareKilometer.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtSquareMegameter.Text = SquareMegameter.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtSquareMeter.Text = SquareMeter.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtSquareMile.Text = SquareMile.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtSquareMileNautical.Text = SquareMileNautical.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtSquareMileSurvey.Text = SquareMileSurvey.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtSquareMillimeter.Text = SquareMillimeter.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtSquareYard.Text = SquareYard.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtSquareYardSurvey.Text = SquareYardSurvey.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
+            TxtAcre.Text = Acre.ToString("#,##0.##############################")
+            TxtAcreSurvey.Text = AcreSurvey.ToString("#,##0.##############################")
+            TxtSquareCentimeter.Text = SquareCentimeter.ToString("#,##0.##############################")
+            TxtCityBlockEast.Text = SquareCityBlockEast.ToString("#,##0.##############################")
+            TxtCityBlockMidwest.Text = SquareCityBlockMidwest.ToString("#,##0.##############################")
+            TxtCityBlockSouth.Text = SquareCityBlockSouth.ToString("#,##0.##############################")
+            TxtSquareCubit.Text = SquareCubit.ToString("#,##0.##############################")
+            TxtSquareDecimeter.Text = SquareDecimeter.ToString("#,##0.##############################")
+            TxtSquareDekamter.Text = SquareDekameter.ToString("#,##0.##############################")
+            TxtSquareFoot.Text = SquareFoot.ToString("#,##0.##############################")
+            TxtSquareFootSurvey.Text = SquareFootSurvey.ToString("#,##0.##############################")
+            TxtSquareFurlong.Text = SquareFurlong.ToString("#,##0.##############################")
+            TxtSquareHectometer.Text = SquareHectometer.ToString("#,##0.##############################")
+            TxtSquareInch.Text = SquareInch.ToString("#,##0.##############################")
+            TxtSquareInchSurvey.Text = SquareInchSurvey.ToString("#,##0.##############################")
+            TxtSquareKilometer.Text = SquareKilometer.ToString("#,##0.##############################")
+            TxtSquareMegameter.Text = SquareMegameter.ToString("#,##0.##############################")
+            TxtSquareMeter.Text = SquareMeter.ToString("#,##0.##############################")
+            TxtSquareMile.Text = SquareMile.ToString("#,##0.##############################")
+            TxtSquareMileNautical.Text = SquareMileNautical.ToString("#,##0.##############################")
+            TxtSquareMileSurvey.Text = SquareMileSurvey.ToString("#,##0.##############################")
+            TxtSquareMillimeter.Text = SquareMillimeter.ToString("#,##0.##############################")
+            TxtSquareYard.Text = SquareYard.ToString("#,##0.##############################")
+            TxtSquareYardSurvey.Text = SquareYardSurvey.ToString("#,##0.##############################")
 
         End If
     End Sub

@@ -212,12 +212,14 @@ Partial Public Class Form2
             If String.IsNullOrWhiteSpace(TxtUnitNumberWeight.Text) Then
                 TxtUnitNumberWeight.Text = "1"
             End If
+            ' Text that is no number, such as "." or "1..2", converts nothing.
+            If Not Decimal.TryParse(TxtUnitNumberWeight.Text, Globalization.NumberStyles.Number, Globalization.CultureInfo.InvariantCulture, Nothing) Then Exit Sub
             ChoiceWeight = CmbChoiceWeight.Text
             ' 1 ounce = 28.349523125 g, 1 pound = 16 ounces = 453.59237 g and 1 (short) ton =
             ' 2000 pounds = 907184.74 g.
             Select Case ChoiceWeight
                 Case "Grams"
-                    UnitNumberWeight = TxtUnitNumberWeight.Text
+                    UnitNumberWeight = Decimal.Parse(TxtUnitNumberWeight.Text, Globalization.CultureInfo.InvariantCulture)
                     Gram = UnitNumberWeight
                     Kilogram = Gram / 1000
                     Milligram = Gram * 1000
@@ -225,7 +227,7 @@ Partial Public Class Form2
                     Pound = Gram / 453.59237
                     Ton = Gram / 907184.74
                 Case "Kilograms"
-                    UnitNumberWeight = TxtUnitNumberWeight.Text
+                    UnitNumberWeight = Decimal.Parse(TxtUnitNumberWeight.Text, Globalization.CultureInfo.InvariantCulture)
                     Kilogram = UnitNumberWeight
                     Gram = Kilogram * 1000
                     Milligram = Kilogram * 1000000
@@ -233,7 +235,7 @@ Partial Public Class Form2
                     Pound = Kilogram / 0.45359237
                     Ton = Kilogram / 907.18474
                 Case "Milligrams"
-                    UnitNumberWeight = TxtUnitNumberWeight.Text
+                    UnitNumberWeight = Decimal.Parse(TxtUnitNumberWeight.Text, Globalization.CultureInfo.InvariantCulture)
                     Milligram = UnitNumberWeight
                     Gram = Milligram / 1000
                     Kilogram = Milligram / 1000000
@@ -241,7 +243,7 @@ Partial Public Class Form2
                     Pound = Milligram / 453592.37
                     Ton = Milligram / 907184740
                 Case "Ounces"
-                    UnitNumberWeight = TxtUnitNumberWeight.Text
+                    UnitNumberWeight = Decimal.Parse(TxtUnitNumberWeight.Text, Globalization.CultureInfo.InvariantCulture)
                     Ounce = UnitNumberWeight
                     Gram = Ounce * 28.349523125
                     Kilogram = Ounce * 0.028349523125
@@ -249,7 +251,7 @@ Partial Public Class Form2
                     Pound = Ounce / 16
                     Ton = Ounce / 32000
                 Case "Pounds"
-                    UnitNumberWeight = TxtUnitNumberWeight.Text
+                    UnitNumberWeight = Decimal.Parse(TxtUnitNumberWeight.Text, Globalization.CultureInfo.InvariantCulture)
                     Pound = UnitNumberWeight
                     Gram = Pound * 453.59237
                     Kilogram = Pound * 0.45359237
@@ -257,7 +259,7 @@ Partial Public Class Form2
                     Ounce = Pound * 16
                     Ton = Pound / 2000
                 Case "Tons"
-                    UnitNumberWeight = TxtUnitNumberWeight.Text
+                    UnitNumberWeight = Decimal.Parse(TxtUnitNumberWeight.Text, Globalization.CultureInfo.InvariantCulture)
                     Ton = UnitNumberWeight
                     Gram = Ton * 907184.74
                     Kilogram = Ton * 907.18474
@@ -265,12 +267,12 @@ Partial Public Class Form2
                     Ounce = Ton * 32000
                     Pound = Ton * 2000
             End Select
-            TxtGrams.Text = Gram.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtKilograms.Text = Kilogram.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtMilligrams.Text = Milligram.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtOunces.Text = Ounce.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtPound.Text = Pound.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-            TxtTon.Text = Ton.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
+            TxtGrams.Text = Gram.ToString("#,##0.##############################")
+            TxtKilograms.Text = Kilogram.ToString("#,##0.##############################")
+            TxtMilligrams.Text = Milligram.ToString("#,##0.##############################")
+            TxtOunces.Text = Ounce.ToString("#,##0.##############################")
+            TxtPound.Text = Pound.ToString("#,##0.##############################")
+            TxtTon.Text = Ton.ToString("#,##0.##############################")
         End If
     End Sub
 
@@ -287,18 +289,19 @@ Partial Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Counts the span between the two pickers' values, part days included. A month is the
-    ''' average 30.4375 days (365.25 / 12) and a year 365.25 days.
+    ''' Counts the span between the two pickers' values, part days included, in the whole
+    ''' seconds that the pickers show. A month is the average 30.4375 days (365.25 / 12) and a
+    ''' year 365.25 days.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        TotalDays = (DateTimePickerEndDate.Value - DateTimePickerStartDate.Value).TotalDays
+        TotalDays = (DateTimePickerEndDate.Value.Ticks \ TimeSpan.TicksPerSecond - DateTimePickerStartDate.Value.Ticks \ TimeSpan.TicksPerSecond) / 86400
         TotalWeeks = TotalDays / 7
         TotalMonths = TotalDays / 30.4375
         TotalYears = TotalDays / 365.25
-        TxtTotalDays.Text = TotalDays.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-        TxtTotalWeeks.Text = TotalWeeks.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-        TxtTotalMonths.Text = TotalMonths.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
-        TxtTotalYears.Text = TotalYears.ToString("###, ###, ###, ###, ###, ###, ###, ###, ###, ##0.##############################")
+        TxtTotalDays.Text = TotalDays.ToString("#,##0.##############################")
+        TxtTotalWeeks.Text = TotalWeeks.ToString("#,##0.##############################")
+        TxtTotalMonths.Text = TotalMonths.ToString("#,##0.##############################")
+        TxtTotalYears.Text = TotalYears.ToString("#,##0.##############################")
     End Sub
 
 End Class

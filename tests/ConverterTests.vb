@@ -30,9 +30,9 @@ Public Class ConverterTests
         Press(box, amount & ControlChars.Cr)
     End Sub
 
-    ''' <summary>The number a result box shows, without the format's spaces and group commas.</summary>
+    ''' <summary>The number a result box shows, without its group commas.</summary>
     Private Shared Function Shown(box As TextBox) As String
-        Return box.Text.Replace(" ", "").Replace(",", "")
+        Return box.Text.Replace(",", "")
     End Function
 
     ''' <summary>Each tab's combo box, input box, one result box and the unit its first key picks.</summary>
@@ -88,6 +88,34 @@ Public Class ConverterTests
     Public Sub AreaAcreToSquareFeet()
         Convert(Converter.CmbChoiceArea, "Acre", Converter.TxtUnitNumberArea, "1")
         Assert.Equal("43560", Shown(Converter.TxtSquareFoot))
+    End Sub
+
+    <Fact>
+    Public Sub PointIsTheDecimalPointInEveryCulture()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Convert(Converter.CmbChoiceLength, "Foot", Converter.TxtUnitNumberLength, "1.5")
+            Assert.Equal("18", Converter.TxtInch.Text)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TextThatIsNoNumberConvertsNothing()
+        For Each page In Tabs()
+            For Each typed In {".", "1..2"}
+                page.Item2.Text = ""
+                Press(page.Item2, typed & ControlChars.Cr)
+                Assert.Equal("", page.Item3.Text)
+            Next
+        Next
+        For Each box In {Converter.TxtUnitNumberTemperature, Converter.TxtUnitNumberArea}
+            box.Text = ""
+            Press(box, "-" & ControlChars.Cr)
+        Next
+        Assert.Equal("", Converter.TxtKelvin.Text & Converter.TxtSquareFoot.Text)
     End Sub
 
     <Fact>

@@ -14,7 +14,8 @@ Public Class DateTimeTests
 
     <Fact>
     Public Sub CalculateCountsPartDaysWeeksMonthsAndYears()
-        Calculate(#01/01/2026 00:00:00#, #01/15/2026 12:00:00#)
+        ' The pickers show whole seconds; the start's unseen milliseconds are not counted.
+        Calculate(#01/01/2026 00:00:00#.AddMilliseconds(999), #01/15/2026 12:00:00#)
         Assert.Equal("14.5", Converter.TxtTotalDays.Text.Trim())
         Assert.StartsWith("2.0714285714", Converter.TxtTotalWeeks.Text.Trim())
         Assert.StartsWith("0.4763860369", Converter.TxtTotalMonths.Text.Trim())

@@ -22,9 +22,26 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub HelpHelpStartsTheHelpViewer()
-        ' The README's test command, like its start command, puts stubs/ (hh.exe) on PATH.
-        Assert.Null(Record.Exception(Sub() Converter.HelpToolStripMenuItem1.PerformClick()))
+    Public Sub HelpHelpOpensTheHelpFileInTheProgramsFolder()
+        ' An hh.exe that writes down the file it is asked to open goes first on PATH.
+        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+        Dim opened = IO.Path.Combine(folder, "opened")
+        Dim viewer = IO.Path.Combine(folder, "hh.exe")
+        IO.File.WriteAllText(viewer, "#!/bin/sh" & vbLf & "echo ""$*"" > """ & opened & """" & vbLf)
+        Process.Start("chmod", "+x """ & viewer & """").WaitForExit()
+        Dim path = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", folder & IO.Path.PathSeparator & path)
+        Try
+            Converter.HelpToolStripMenuItem1.PerformClick()
+            For wait = 1 To 100
+                If IO.File.Exists(opened) AndAlso IO.File.ReadAllText(opened).EndsWith(vbLf) Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Assert.Equal(IO.Path.Combine(Application.StartupPath, "UMC Help Project.chm") & vbLf, IO.File.ReadAllText(opened))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+            IO.Directory.Delete(folder, True)
+        End Try
     End Sub
 
     <Fact>
