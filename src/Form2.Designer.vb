@@ -8,7 +8,7 @@ Partial Class Form2
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form2))
-        Me.Volume = New System.Windows.Forms.TabControl
+        Me.ConverterTabs = New System.Windows.Forms.TabControl
         Me.TabPage1 = New System.Windows.Forms.TabPage
         Me.Label36 = New System.Windows.Forms.Label
         Me.Label101 = New System.Windows.Forms.Label
@@ -231,7 +231,7 @@ Partial Class Form2
         Me.Label37 = New System.Windows.Forms.Label
         Me.Button1 = New System.Windows.Forms.Button
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
-        Me.Volume.SuspendLayout()
+        Me.ConverterTabs.SuspendLayout()
         Me.TabPage1.SuspendLayout()
         Me.TabPage2.SuspendLayout()
         Me.TabVolume.SuspendLayout()
@@ -242,20 +242,20 @@ Partial Class Form2
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
-        'Volume
+        'ConverterTabs
         '
-        Me.Volume.Controls.Add(Me.TabPage1)
-        Me.Volume.Controls.Add(Me.TabPage2)
-        Me.Volume.Controls.Add(Me.TabVolume)
-        Me.Volume.Controls.Add(Me.TabPage3)
-        Me.Volume.Controls.Add(Me.TabPage4)
-        Me.Volume.Controls.Add(Me.TabPage5)
-        Me.Volume.Controls.Add(Me.TabPage6)
-        Me.Volume.Location = New System.Drawing.Point(0, 24)
-        Me.Volume.Name = "Volume"
-        Me.Volume.SelectedIndex = 0
-        Me.Volume.Size = New System.Drawing.Size(1322, 620)
-        Me.Volume.TabIndex = 0
+        Me.ConverterTabs.Controls.Add(Me.TabPage1)
+        Me.ConverterTabs.Controls.Add(Me.TabPage2)
+        Me.ConverterTabs.Controls.Add(Me.TabVolume)
+        Me.ConverterTabs.Controls.Add(Me.TabPage3)
+        Me.ConverterTabs.Controls.Add(Me.TabPage4)
+        Me.ConverterTabs.Controls.Add(Me.TabPage5)
+        Me.ConverterTabs.Controls.Add(Me.TabPage6)
+        Me.ConverterTabs.Location = New System.Drawing.Point(0, 24)
+        Me.ConverterTabs.Name = "ConverterTabs"
+        Me.ConverterTabs.SelectedIndex = 0
+        Me.ConverterTabs.Size = New System.Drawing.Size(1322, 620)
+        Me.ConverterTabs.TabIndex = 0
         '
         'TabPage1
         '
@@ -2546,13 +2546,13 @@ Partial Class Form2
         Me.ClientSize = New System.Drawing.Size(1304, 656)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Label37)
-        Me.Controls.Add(Me.Volume)
+        Me.Controls.Add(Me.ConverterTabs)
         Me.Controls.Add(Me.MenuStrip1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MainMenuStrip = Me.MenuStrip1
         Me.Name = "Form2"
         Me.Text = "Ultimate Measurement Converter"
-        Me.Volume.ResumeLayout(False)
+        Me.ConverterTabs.ResumeLayout(False)
         Me.TabPage1.ResumeLayout(False)
         Me.TabPage1.PerformLayout()
         Me.TabPage2.ResumeLayout(False)

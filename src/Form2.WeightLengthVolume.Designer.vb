@@ -1,7 +1,7 @@
 Partial Class Form2
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents Volume As System.Windows.Forms.TabControl
+    Friend WithEvents ConverterTabs As System.Windows.Forms.TabControl
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
     Friend WithEvents Label9 As System.Windows.Forms.Label

@@ -6,7 +6,7 @@ Public Class DateTimeTests
 
     Private Sub Calculate(start As Date, finish As Date)
         Converter.Show()
-        Converter.Volume.SelectedTab = Converter.TabPage6
+        Converter.ConverterTabs.SelectedTab = Converter.TabPage6
         Converter.DateTimePickerStartDate.Value = start
         Converter.DateTimePickerEndDate.Value = finish
         Converter.Button2.PerformClick()

@@ -33,7 +33,7 @@ Public Class TrialTests
         Notice().OK_Button.PerformClick()
         Assert.Null(Notice())
         Dim converter = Application.OpenForms.OfType(Of WindowsApplication1.Form2)().Single()
-        Assert.Equal(7, converter.Volume.TabPages.Count)
+        Assert.Equal(7, converter.ConverterTabs.TabPages.Count)
     End Sub
 
     <Fact>
