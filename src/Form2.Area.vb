@@ -10,12 +10,12 @@ Partial Public Class Form2
             ChoiceArea = "Acre"
         End If
 
-        ' Digits (the range strictly between "/" and ":" is exactly "0" to "9"), backspace
-        ' (ChrW(8)), the decimal point and the minus sign go into the box unchanged, and nothing
+        ' Digits (the range strictly between "/" and ":" is exactly "0" to "9"), backspace,
+        ' the decimal point and the minus sign go into the box unchanged, and nothing
         ' is recalculated. Conversion runs only when the key falls outside this set, for example
         ' Enter or a letter. Typing a number therefore never updates the results until such a key
         ' is pressed.
-        If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c Or e.KeyChar = "-"c Then
+        If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ControlChars.Back Or e.KeyChar = "."c Or e.KeyChar = "-"c Then
             e.Handled = False
         Else
             ' The key that starts the conversion is swallowed, so a letter or Enter used to

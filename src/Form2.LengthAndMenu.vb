@@ -13,8 +13,8 @@ Partial Public Class Form2
             CmbChoiceLength.Text = "Inch"
             ChoiceLength = "Inch"
         End If
-        ' Codes 48 to 57 are the digits 0 to 9, 8 is Backspace and 46 is the decimal point.
-        If ((e.KeyChar > ChrW(47) And e.KeyChar < ChrW(58)) Or e.KeyChar = ChrW(8) Or e.KeyChar = ChrW(46)) Then
+        ' The digits 0 to 9 lie between "/" and ":"; they, Backspace and the point edit the box.
+        If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ControlChars.Back Or e.KeyChar = "."c Then
             e.Handled = False
         Else
             e.Handled = True

@@ -13,7 +13,7 @@ Partial Public Class Form2
         ' Only digits 0 to 9, backspace and '.' reach the box; these keys are passed through and
         ' never trigger a conversion. Every other key, such as Enter, is swallowed and recomputes
         ' all sixteen boxes.
-        If (e.KeyChar > Chr(47) And e.KeyChar < Chr(58)) Or e.KeyChar = Chr(8) Or e.KeyChar = "." Then
+        If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ControlChars.Back Or e.KeyChar = "."c Then
             e.Handled = False
         Else
             e.Handled = True

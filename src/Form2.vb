@@ -205,7 +205,7 @@ Partial Public Class Form2
             ChoiceWeight = "Ounces"
         End If
         ' Digits, Backspace and the point edit the box; any other key, such as Enter, converts.
-        If ((e.KeyChar > ChrW(47) And e.KeyChar < ChrW(58)) Or e.KeyChar = ChrW(8) Or e.KeyChar = ChrW(46)) Then
+        If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ControlChars.Back Or e.KeyChar = "."c Then
             e.Handled = False
         Else
             e.Handled = True
