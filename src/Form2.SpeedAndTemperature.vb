@@ -1,11 +1,6 @@
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
-#Region "Declaration Variables"
-
-#End Region
-
-
     Private Sub TxtUnitNumberSpeed_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxtUnitNumberSpeed.KeyPress
         ' This runs on every key press. Only the combo text it sets matters, because ChoiceSpeed
         ' is read again from the combo box before the Select Case.
